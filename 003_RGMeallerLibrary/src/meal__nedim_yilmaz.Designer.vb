@@ -1,0 +1,6 @@
+Option Strict On
+Option Explicit On
+
+
+Public Class meal__nedim_yilmaz
+End Class

@@ -1,0 +1,6 @@
+Option Strict On
+Option Explicit On
+
+
+Public Class meal_ahmet_varol
+End Class
