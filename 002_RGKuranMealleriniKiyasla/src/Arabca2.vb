@@ -1,0 +1,5 @@
+''' <summary>
+''' Declares no members; only the class name exists in this namespace.
+''' </summary>
+Public Class Arabca2
+End Class
