@@ -40,7 +40,9 @@ Public Class LibraryTests
         Assert.Equal("أَحَدٌ", Sozluk.GetKeyStr(112, 1, 4))
         Assert.Equal("de ki", Sozluk.GetKeyDesc(112, 1, 1))
         Assert.Equal("4", Sozluk.GetKeyDesc(112, 1, -1))
-        Assert.Equal(0, Sozluk.AyetinKacKelimesiVar(2, 1))
+        For sNo As Integer = 2 To 114
+            Assert.Equal(If(sNo = 112, 4, 0), Sozluk.AyetinKacKelimesiVar(sNo, 1))
+        Next
     End Sub
 
     <Fact>
