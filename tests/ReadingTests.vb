@@ -85,6 +85,7 @@ Public Class ReadingTests
     <Fact>
     Public Sub SearchFoldsTurkishLettersAndReadsVerseLists()
         Dim tree As TreeView = App.Main.TreeViewC
+        Assert.Equal(100, App.Main.SearchBox.Width)
         App.Main.SearchBox.Text = "rab"
         App.Main.btnSearchAll.PerformClick()
         Assert.Equal("1/Fâtiha-2;113/Felak-1;114/Nâs-1", Texts(tree.Nodes))

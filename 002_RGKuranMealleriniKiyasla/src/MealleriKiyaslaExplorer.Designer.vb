@@ -498,6 +498,7 @@ Partial Class MealleriKiyaslaExplorer
         Me.SearchBox.ForeColor = System.Drawing.SystemColors.MenuText
         Me.SearchBox.Name = "SearchBox"
         Me.SearchBox.Size = New System.Drawing.Size(100, 31)
+        Me.SearchBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'btnSearchAll
         '
