@@ -14,7 +14,7 @@ Public Class StartTests
 
     Private Function Setting(ByVal name As String) As String
         Dim x As New XmlDocument
-        x.Load(App.Folder & "dtRSS.xml")
+        x.Load(Commander.FileRSS)
         Dim n As XmlNode = x.SelectSingleNode("/xmlRSS/" & name)
         Return If(n Is Nothing, Nothing, n.InnerText)
     End Function
@@ -30,12 +30,12 @@ Public Class StartTests
 
     <Fact>
     Public Sub LaterStartBringsAnOldSettingsFileToTheVersion()
-        File.WriteAllText(App.Folder & "dtRSS.xml", "<?xml version=""1.0"" encoding=""utf-8""?><xmlRSS><FrxVer>1.0</FrxVer><FrxName></FrxName><FrxMail></FrxMail><FrxAC></FrxAC><FrxSS>10</FrxSS></xmlRSS>")
+        File.WriteAllText(Commander.FileRSS, "<?xml version=""1.0"" encoding=""utf-8""?><xmlRSS><FrxVer>1.0</FrxVer><FrxName></FrxName><FrxMail></FrxMail><FrxAC></FrxAC><FrxSS>10</FrxSS></xmlRSS>")
         Commander.CheckMyRSSVersion()
         Assert.Equal(Commander.GetMyVer(), Setting("FrxVer"))
         Assert.Equal("www.verse-compare.example", Setting("FrxURL"))
         Assert.Equal("10", Setting("FrxSS"))
-        File.WriteAllText(App.Folder & "dtRSS.xml", Commander.GetMYStr("blankDtRSS.xml"))
+        File.WriteAllText(Commander.FileRSS, Commander.GetMYStr("blankDtRSS.xml"))
     End Sub
 
     <Fact>
@@ -83,7 +83,7 @@ Public Class StartTests
     <Fact>
     Public Sub FontSizeItemWritesTheStyleAndTheSetting()
         App.Main.TS_FS_16.PerformClick()
-        Dim css As String = File.ReadAllText(App.Folder & "Style.css")
+        Dim css As String = File.ReadAllText(Commander.FileCSS)
         Assert.Contains("font-size: 16pt", css)
         Assert.Contains("font-size: 20pt", css)
         Assert.Contains("font-size: 24pt", css)
