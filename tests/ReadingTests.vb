@@ -56,6 +56,7 @@ Public Class ReadingTests
 
     <Fact>
     Public Sub PreviousAndNextMoveAmongSiblings()
+        Assert.True(App.Main.tsOnceki.Image IsNot Nothing AndAlso App.Main.tsSonraki.Image IsNot Nothing)
         Dim sura As TreeNode = App.Main.TreeViewC.Nodes(1)
         App.Main.TreeViewC.SelectedNode = sura.Nodes(0)
         Assert.False(App.Main.tsOnceki.Enabled)
