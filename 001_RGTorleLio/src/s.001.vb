@@ -11,9 +11,9 @@ Public Class Sozluk
 
     ''' <summary>
     ''' Every GetSozlukStr call replaces this before reading from it, so it only ever reflects the
-    ''' latest sNo requested.
+    ''' latest sNo requested on the calling thread: each thread has its own.
     ''' </summary>
-    Public Shared resSozluk As System.Resources.ResourceManager
+    <ThreadStatic> Public Shared resSozluk As System.Resources.ResourceManager
 
     ''' <summary>
     ''' Returns one resource string for verse aNo of chapter sNo. Keys take three forms: "7.cnt" for
