@@ -35,6 +35,28 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
+    Public Sub IdsWithoutATableReadNothing()
+        Mealler.GetMealStr(1, 1, 4)
+        For Each id As Integer In {-1, 0, 32, 100, 118, 200}
+            Assert.Null(Mealler.GetMealStr(id, 1, 4))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CallersAtOnceEachReadTheirOwnTable()
+        Dim words() As String = {Sozluk.GetKeyStr(1, 1, 1), Sozluk.GetKeyStr(112, 1, 1)}
+        Dim verses() As String = {Mealler.GetMealStr(2, 1, 4), Mealler.GetMealStr(3, 1, 4)}
+        Dim wrong As Integer = 0
+        Threading.Tasks.Parallel.For(0, 200000, Sub(i)
+                                                   Dim k As Integer = i Mod 2
+                                                   If Sozluk.GetKeyStr(If(k = 0, 1, 112), 1, 1) <> words(k) OrElse Mealler.GetMealStr(2 + k, 1, 4) <> verses(k) Then
+                                                       Threading.Interlocked.Increment(wrong)
+                                                   End If
+                                               End Sub)
+        Assert.Equal(0, wrong)
+    End Sub
+
+    <Fact>
     Public Sub GlossaryCountsWordsAndMeanings()
         Assert.Equal(4, Sozluk.AyetinKacKelimesiVar(112, 1))
         Assert.Equal("أَحَدٌ", Sozluk.GetKeyStr(112, 1, 4))

@@ -64,9 +64,9 @@ Public Class Mealler
 
     ''' <summary>
     ''' Every public function here replaces this field before reading from it. No manager survives
-    ''' from one call to the next by design.
+    ''' from one call to the next by design, and each thread has its own.
     ''' </summary>
-    Shared resMeal As System.Resources.ResourceManager
+    <ThreadStatic> Shared resMeal As System.Resources.ResourceManager
 
     ''' <summary>
     ''' Equals the count of the 1 to 31 block. Adding a translator there means updating this and
@@ -190,10 +190,12 @@ Public Class Mealler
             Case 117
                 resMeal = New System.Resources.ResourceManager(GetType(meal__bir_heyet))
 
+            Case Else
+                Return Nothing
         End Select
         ' The key is "chapter.verse". For example, chapter 2, verse 255 gives "2.255". Only the
-        ' IDs listed in the Select assign resMeal before this read. Arabca (-1) and TurkceOkunus
-        ' (0) have no Case.
+        ' IDs listed in the Select assign resMeal before this read. Arabca (-1), TurkceOkunus
+        ' (0) and the other IDs without a table read Nothing, as an absent key does.
         Return (resMeal.GetString(sureNo & "." & ayetNo))
 
     End Function
