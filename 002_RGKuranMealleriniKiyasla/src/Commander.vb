@@ -629,15 +629,15 @@ Module Commander
             Dim kAyetNo, fAyetNo As Integer
             For i = 0 To aryStr.Length - 1
                 sSip = Split(aryStr(i), "-")
-                If sSip.Length = 2 Then
+                If sSip.Length = 2 AndAlso IsNumeric(sSip(0)) Then
                     mS = CType(sSip(0), Integer)
                     ayetStr = sSip(1)
                     aryAyetNos = Split(ayetStr, "~")
                     kAyetNo = 0
                     fAyetNo = 0
-                    kAyetNo = CType(aryAyetNos(0), Integer)
+                    kAyetNo = MInt(aryAyetNos(0))
                     If aryAyetNos.Length = 2 Then
-                        fAyetNo = CType(aryAyetNos(1), Integer)
+                        fAyetNo = MInt(aryAyetNos(1))
                     Else
                         fAyetNo = kAyetNo
                     End If
@@ -852,7 +852,7 @@ Module Commander
         Dim sR As New StreamReader(FileRSS, trEnc, True)
         Dim XMLStr As String = sR.ReadToEnd
         sR.Close()
-        Dim currentSS As Integer = GetMyFontSize()
+        Dim currentSS As String = Split(Split(XMLStr, "<FrxSS>")(1), "</FrxSS>")(0)
         iC = 0
         XMLStr = XMLStr.Replace("<FrxSS>" & currentSS & "</FrxSS>", "<FrxSS>" & newFontSize & "</FrxSS>")
 
