@@ -344,8 +344,8 @@ Module Commander
     Public Sub FillTreeViewAsKitap(ByVal myTree As TreeView)
         myTree.Nodes.Clear()
         Dim kitapMax As Integer = MInt(GetKurandakiIslamStr(".cnt"))
-        Dim TM, Mr As TreeNode
-        Dim i, j, k, bolumSayisi As Integer
+        Dim TM As TreeNode
+        Dim i, j, bolumSayisi As Integer
 
         For i = 0 To kitapMax
             If i > 0 Then
@@ -353,7 +353,7 @@ Module Commander
                 bolumSayisi = MInt(GetKurandakiIslamStr(i & ".cnt"))
                 If bolumSayisi > 0 Then
                     For j = 1 To bolumSayisi
-                        Mr = TM.Nodes.Add(i & "." & j & ". " & GetKurandakiIslamStr(i & "." & j))
+                        TM.Nodes.Add(i & "." & j & ". " & GetKurandakiIslamStr(i & "." & j))
                     Next
                 End If
             Else
@@ -364,7 +364,7 @@ Module Commander
 
     'Kitaptan gelen yazilarin HTMLleri
     Public Function GetMyKitapBolum(ByVal selStr As String, ByRef my_text As String, ByRef bolumNo As Integer, ByRef altBolumNo As Integer) As String
-        Dim myI, myDesc As String
+        Dim myDesc As String
         Dim arySStr() As String = Split(selStr, ".", 3)
 
         Dim myTExt As String
@@ -398,10 +398,9 @@ Module Commander
     'Yardim Menusu
     Public Sub FillTreeViewAsHelp(ByVal myTree As TreeView)
         Dim yardimMax As Integer = CType(GetMYStr("help.cnt"), Integer)
-        Dim mS As TreeNode
         Dim i As Integer
         For i = 0 To yardimMax - 1
-            mS = myTree.Nodes.Add(GetMYStr("help" & i))
+            myTree.Nodes.Add(GetMYStr("help" & i))
         Next
     End Sub
 
@@ -411,10 +410,9 @@ Module Commander
 
     Public Sub FillTreeViewAsOnline(ByVal myTree As TreeView)
         Dim linkMax As Integer = MInt(GetMYStr("link.cnt"))
-        Dim mS As TreeNode
         Dim j As Integer
         For j = 1 To linkMax
-            mS = myTree.Nodes.Add(j & ". " & GetMYStr("link." & j))
+            myTree.Nodes.Add(j & ". " & GetMYStr("link." & j))
         Next
     End Sub
 
@@ -578,7 +576,6 @@ Module Commander
     End Function
 
     Public Sub RenderAyniAyet(ByVal MWriter As StringWriter)
-        Dim MyAyetOkundu, myAyetOkundu2 As Integer
         Dim foundAyetCnt, differentAyetCnt As Integer
         With MWriter
             Dim mI, mJ As Integer
@@ -618,7 +615,6 @@ Module Commander
     End Sub
 
     Public Sub SearchQ(ByVal myTree As TreeView, ByVal qx As String)
-        Dim myNode As TreeNode
         If Left(qx, 1) = ";" Then
             Dim aryStr() As String = Split(qx, ";")
             Dim i As Integer
@@ -643,7 +639,7 @@ Module Commander
                     End If
                     Dim j As Integer
                     For j = kAyetNo To fAyetNo
-                        myNode = myTree.Nodes.Add(BaslikEkle(mS, j))
+                        myTree.Nodes.Add(BaslikEkle(mS, j))
                     Next
                 End If
             Next
@@ -659,7 +655,7 @@ Module Commander
                     mAyetC = myReplacer(mAyetP)
                     mTrcmC = myReplacer(mTrcmP)
                     If InStr(mTrcmC, qx) > 0 Or InStr(mAyetC, qx) > 0 Then
-                        myNode = myTree.Nodes.Add(BaslikEkle(mI, mJ))
+                        myTree.Nodes.Add(BaslikEkle(mI, mJ))
                     End If
                 Next
             Next
@@ -848,19 +844,17 @@ Module Commander
 
     Public Sub SaveMyFontStyles(ByVal newFontSize As Integer)
         Dim MyCSS As String
-        Dim iC As Integer
         Dim sR As New StreamReader(FileRSS, trEnc, True)
         Dim XMLStr As String = sR.ReadToEnd
         sR.Close()
         Dim currentSS As String = Split(Split(XMLStr, "<FrxSS>")(1), "</FrxSS>")(0)
-        iC = 0
         XMLStr = XMLStr.Replace("<FrxSS>" & currentSS & "</FrxSS>", "<FrxSS>" & newFontSize & "</FrxSS>")
 
         Dim sW As New StreamWriter(FileRSS)
         sW.Write(XMLStr)
         sW.Close()
 
-        MyCSS = GetMYStr("MyStyles_" & iC)
+        MyCSS = GetMYStr("MyStyles_0")
         MyCSS = MyCSS.Replace("%size1%", newFontSize.ToString)
         MyCSS = MyCSS.Replace("%size2%", (newFontSize + 4).ToString)
         MyCSS = MyCSS.Replace("%size3%", (newFontSize + 8).ToString)
@@ -876,7 +870,7 @@ Module Commander
         Dim aryStr() As String = Split(myArray, ";")
 
         Dim sSip() As String
-        Dim mS1, mS2 As Integer
+        Dim mS1 As Integer
         Dim ayetStr As String
         Dim aryAyetNos() As String
         Dim kAyetNo, fAyetNo As Integer

@@ -94,7 +94,7 @@ Public Class MealleriKiyaslaExplorer
     ''' dialog opens modally. With activation, the two welcome resources are shown, and %img_root%
     ''' is replaced in the left one.
     ''' </summary>
-    Private Function UserCheck() As Boolean
+    Private Sub UserCheck()
         Dim strIni As Boolean = AmIActivated()
 
 
@@ -113,7 +113,7 @@ Public Class MealleriKiyaslaExplorer
             LeftWebBrowser1.DocumentText = RenderOneResxOnHTML("strTeblig14022006").Replace("%img_root%", GetMyImName(""))
             RightWebBrowser1.DocumentText = RenderOneResxOnHTML("strHidayetGizlendi")
         End If
-    End Function
+    End Sub
 
     Private Sub tsReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsReset.Click
         LoadTree()
@@ -290,7 +290,6 @@ Public Class MealleriKiyaslaExplorer
 
 #Region "Right Select Tab"
     Private Sub RightTabControl_Selecting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles RightTabControl.Selecting
-        Dim MyCmd As Integer = 1
     End Sub
 
     ''' <summary>
@@ -570,8 +569,6 @@ Public Class MealleriKiyaslaExplorer
 
 
     Private Sub TreeViewOnline_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
-        Dim strP1 As String = TreeViewC.SelectedNode.Text
-
 
     End Sub
 
@@ -607,14 +604,10 @@ Public Class MealleriKiyaslaExplorer
     ''' the snapshot. The new page is added before GetNewBrowser, so TabCount already includes it.
     ''' </summary>
     Private Sub DublicateTab(ByVal myTab As TabControl)
-        Dim iCount As Integer = myTab.TabCount
-
         Dim NewTabPage As New TabPage
         myTab.Controls.Add(NewTabPage)
 
-        Dim NewBrowser As New WebBrowser
-
-        NewBrowser = GetNewBrowser(myTab)
+        Dim NewBrowser As WebBrowser = GetNewBrowser(myTab)
         NewTabPage.Controls.Add(NewBrowser)
         NewBrowser.Dock = DockStyle.Fill
         If myTab.Name = "LeftTabControl" Then
