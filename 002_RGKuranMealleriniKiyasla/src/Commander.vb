@@ -428,7 +428,7 @@ Module Commander
             mAyet = HidayetAyetleri(k)
             tN = tNA.Nodes.Add(BaslikEkle(MInt(Left(mAyet, 2)), MInt(Right(mAyet, 3))))
             k += 1
-        Loop Until k = 74 + 1
+        Loop Until k = HidayetAyetleri.Length
         If SortByName Then
             For myPos = 1 To MaxSureNo
                 For gAyet = 1 To MaxSureNo

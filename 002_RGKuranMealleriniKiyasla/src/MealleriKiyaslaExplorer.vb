@@ -56,7 +56,7 @@ Public Class MealleriKiyaslaExplorer
             Dim iDoğruyol As Integer = 0
             Dim iKılavuz As Integer = 0
 
-            For iSure As Integer = 1 To 114
+            For iSure As Integer = 1 To MaxSureNo
                 ' Chapters run 1 to 114. Each chapter's verse count comes from
                 ' Commander.SureNinKacAyetiVar.
                 For iAyet As Integer = 1 To Commander.SureNinKacAyetiVar(iSure)
